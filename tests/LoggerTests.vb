@@ -61,7 +61,6 @@ Public Class LoggerTests
 
     <Fact>
     Public Sub Button5_ErasesTheChipAndWritesFreesolHex()
-        Press(form.Button2)
         IO.File.WriteAllBytes(IO.Path.Combine(logger, "flash"), New Byte(131071) {})
         IO.File.WriteAllText("Freesol.hex", ":100000000C9446000C945E000C945E000C945E0010" & vbCrLf & ":02001000FFCF20" & vbCrLf & ":00000001FF" & vbCrLf)
         Press(form.Button5)
@@ -73,7 +72,6 @@ Public Class LoggerTests
 
     <Fact>
     Public Sub Button6_ReadsTheEepromIntoEepromTxt()
-        Press(form.Button2)
         IO.File.WriteAllBytes(IO.Path.Combine(logger, "eeprom"), Pattern(4096))
         Press(form.Button6)
         Assert.Equal(Pattern(4096), IO.File.ReadAllBytes(IO.Path.Combine(work, "eeprom.txt")))
