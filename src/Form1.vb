@@ -623,13 +623,16 @@ Public Class Form1
         ' ReadToEnd never returns.
         input.Close()
 
+        ' The error text is read while the output is read to its end, so a tool that writes more
+        ' errors than the pipe holds does not wait for this form, nor the form for it.
+        Dim errorText = proc.StandardError.ReadToEndAsync()
         Dim output1 As String
         Using reader As System.IO.StreamReader = proc.StandardOutput
             output1 = reader.ReadToEnd()
         End Using
         Dim output2 As String
         Using reader As System.IO.StreamReader = proc.StandardError
-            output2 = reader.ReadToEnd()
+            output2 = errorText.Result
         End Using
 
         proc.WaitForExit()

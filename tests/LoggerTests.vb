@@ -71,6 +71,15 @@ Public Class LoggerTests
     End Sub
 
     <Fact>
+    Public Sub Button5_ShowsAnErrorTextLargerThanThePipeHolds()
+        ' timeout ends the command should the form stop reading while the errors fill the pipe.
+        form.TextBox25.Text = "timeout 20 sh -c 'seq 20000 >&2; echo fertig'"
+        Press(form.Button5)
+        Assert.Contains(vbLf & "fertig" & vbLf, form.TextBox20.Text)
+        Assert.EndsWith(vbLf & "20000" & vbLf, form.TextBox20.Text)
+    End Sub
+
+    <Fact>
     Public Sub Button6_ReadsTheEepromIntoEepromTxt()
         IO.File.WriteAllBytes(IO.Path.Combine(logger, "eeprom"), Pattern(4096))
         Press(form.Button6)
