@@ -93,8 +93,7 @@ Public Class Form1
 
             hextemp = MidByteGet(Hexfile, 206, 31)
             TextBox12.Text = System.Text.Encoding.Default.GetString(MidByteGet(Hexfile, 206, 31))
-            ' Drops the first and the last of the 32 characters read, the first being the "<"
-            ' written by Button4_Click.
+            ' Drops the first and the last character read, the "<" and ">" written by Button4_Click.
             TextBox12.Text = Mid$(TextBox12.Text, 2, Len(TextBox12.Text) - 2)
 
             TextBox13.Text = System.Text.Encoding.Default.GetString(MidByteGet(Hexfile, 238, 47))
@@ -183,9 +182,8 @@ Public Class Form1
     End Function
 
     ''' <summary>
-    ''' Precondition: the caller cuts Inhalt to Länge first. The first loop writes every character
-    ''' of Inhalt, so a longer string runs past the field into the following bytes. The zero fill
-    ''' only runs when Inhalt is shorter than Länge.
+    ''' Writes at most Länge characters of Inhalt, so a longer string is cut at the end of the field.
+    ''' The zero fill only runs when Inhalt is shorter than Länge.
     ''' </summary>
     Public Sub MidBytePut(ByRef Hex1() As Byte, Start As Integer, Länge As Integer, Inhalt As String)
         ' Einspeicherung eines ASCII-Strings aus Inhalt in das vorgegebene Byte-Array
@@ -197,6 +195,7 @@ Public Class Form1
         Dim i As Integer
 
         Inhaltslänge = Len(Inhalt)
+        If Inhaltslänge > Länge Then Inhaltslänge = Länge
 
         For i = Start To Start + Inhaltslänge - 1
             ' The UTF-16 code of each character becomes the byte, not its Encoding.Default form,
@@ -363,9 +362,8 @@ Public Class Form1
 
         stringtemp = TextBox12.Text
 
-        ' The brackets are added after the cut, so the text passed on is up to 33 characters: 31
-        ' plus "<" and ">".
-        If Len(stringtemp) > 31 Then stringtemp = Strings.Left(stringtemp, 31)
+        ' The address is cut to 29 characters, so with "<" and ">" it fills at most the 31 bytes.
+        If Len(stringtemp) > 29 Then stringtemp = Strings.Left(stringtemp, 29)
 
         stringtemp = "<" & stringtemp & ">"
         MidBytePut(Hexfile, 206, 31, stringtemp)
@@ -401,7 +399,7 @@ Public Class Form1
         '
         stringtemp = TextBox15.Text
 
-        If Len(stringtemp) > 31 Then stringtemp = Strings.Left(stringtemp, 31)
+        If Len(stringtemp) > 29 Then stringtemp = Strings.Left(stringtemp, 29)
 
         stringtemp = "<" & stringtemp & ">"
         MidBytePut(Hexfile, 318, 31, stringtemp)

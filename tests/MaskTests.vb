@@ -112,20 +112,22 @@ Public Class MaskTests
         Using form = ShowForm1()
             Dim file = SaveDefaults(form)
             Dim image = IO.File.ReadAllBytes(file)
-            For Each outside In {0, 100, 2000, 4095}
+            For Each outside In {0, 100, 630, 2000, 4095}
                 image(outside) = &H55
             Next
             IO.File.WriteAllBytes(file, image)
             form.TextBox1.Text = file
             Assert.Empty(Press(form.Button1))
 
+            form.TextBox31.Text = "Stromausfall am Wechselrichter im Keller, bitte pruefen"
             Press(form.Button4)
+            Array.Copy(Ascii("Stromausfall am Wechselrichter im Keller", 40), 0, image, 583, 40)
             Assert.Equal(image, IO.File.ReadAllBytes(file))
 
             form.CheckBox1.Checked = True
             Press(form.Button4)
             Dim cleared = IO.File.ReadAllBytes(file)
-            Assert.Equal(New Byte() {0, 0, 0, 0}, {cleared(0), cleared(100), cleared(2000), cleared(4095)})
+            Assert.Equal(New Byte() {0, 0, 0, 0, 0}, {cleared(0), cleared(100), cleared(630), cleared(2000), cleared(4095)})
             Assert.Equal(Slice(image, 1, 12), Slice(cleared, 1, 12))
         End Using
     End Sub
