@@ -233,7 +233,7 @@ Public Class Form1
         Dim stringtemp As String
         Dim Zahl As Integer
         Dim Restwert As Long
-        Dim Divisor As Long
+        Dim Wert As Long
         Dim Dividend As Long
         Dim stringarray(-1) As String
         Dim eReadinterval As Integer
@@ -414,12 +414,12 @@ Public Class Form1
         MidBytePutByte(Hexfile, 571, CInt(Zahl - (Int(Zahl / 256)) * 256))
 
         ' Einspeicherung der S0-Zählerstand
-        Divisor = CLng(Val(TextBox17.Text))
+        Wert = CLng(Val(TextBox17.Text))
         ' Splits into four bytes, low byte first, by taking the remainder and the quotient of 256
         ' each time. 100000 is stored as 160, 134, 1, 0 at 573..576. Values from 0 to 4294967295
         ' round-trip; higher bits are dropped after byte 576.
-        Restwert = CLng(Divisor - (Int(Divisor / 256)) * 256)
-        Dividend = CLng(Int(Divisor / 256))
+        Restwert = CLng(Wert - (Int(Wert / 256)) * 256)
+        Dividend = CLng(Int(Wert / 256))
 
         MidBytePutByte(Hexfile, 573, CInt(Restwert))
         Restwert = CLng(Dividend - (Int(Dividend / 256)) * 256)
@@ -499,9 +499,9 @@ Public Class Form1
         ' Day number = days since 27.8.2011 + 4256, split low byte first into 625..628. 1.1.2011
         ' is 238 days earlier: 4256 - 238 = 4018 = 0x0FB2, stored as 178, 15, 0, 0.
         i = DateDiff(DateInterval.Day, Vergleich, dt) + 4256
-        Divisor = i
-        Restwert = CLng(Divisor - (Int(Divisor / 256)) * 256)
-        Dividend = CLng(Int(Divisor / 256))
+        Wert = i
+        Restwert = CLng(Wert - (Int(Wert / 256)) * 256)
+        Dividend = CLng(Int(Wert / 256))
 
         MidBytePutByte(Hexfile, 625, CInt(Restwert))
         Restwert = CLng(Dividend - (Int(Dividend / 256)) * 256)
@@ -586,12 +586,12 @@ Public Class Form1
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
-        Dim röckgabe As DialogResult
+        Dim rückgabe As DialogResult
 
-        röckgabe = MessageBox.Show("Die Ertragsdaten des Konfigurationsfiles eeprom.txt aus dem Verzeichnis dieses Programms (!) überschreiben nun die Ertragsdaten in Ihrem Logger. Eventuell sollten Sie ein aktuelles Konfigurationsfile vom Logger einlesen und abändern. Wollen Sie wirklich weitermachen?", "Warnung", MessageBoxButtons.OKCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
+        rückgabe = MessageBox.Show("Die Ertragsdaten des Konfigurationsfiles eeprom.txt aus dem Verzeichnis dieses Programms (!) überschreiben nun die Ertragsdaten in Ihrem Logger. Eventuell sollten Sie ein aktuelles Konfigurationsfile vom Logger einlesen und abändern. Wollen Sie wirklich weitermachen?", "Warnung", MessageBoxButtons.OKCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
 
         ' Cancel is the default button, so Enter aborts the write.
-        If röckgabe = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        If rückgabe = Windows.Forms.DialogResult.Cancel Then Exit Sub
 
         ' eeprom.txt in the command is a relative name, resolved against the working directory cmd
         ' inherits from this process.
@@ -604,7 +604,7 @@ Public Class Form1
     ''' replacing what was there. It runs on the UI thread, so the form does not respond until the
     ''' command finishes.
     ''' </summary>
-    Private Sub CMD_Aufrufen(ByVal Output As String)
+    Private Sub CMD_Aufrufen(ByVal Kommando As String)
 
 
         Dim proc As Process = New Process()
@@ -616,7 +616,7 @@ Public Class Form1
         proc.Start()
 
         Dim input As System.IO.StreamWriter = proc.StandardInput
-        input.WriteLine(Output)
+        input.WriteLine(Kommando)
         ' Closing the input ends cmd after this one line. Without it cmd waits for more input and
         ' ReadToEnd never returns.
         input.Close()
@@ -784,7 +784,7 @@ Public Class Form1
     Private Sub Label30_MouseHover(sender As Object, e As System.EventArgs) Handles Label30.MouseHover
         ToolTip1.Show("Tag, an dem die letzen gültigen 5-Minutenwerte abgespeichert wurden. Hilft bei Stromausfällen, wenn Tag gleich dem heutigen tag ist, werden nach dem Booten die Minutenwerte nicht gelöscht.", Me, MousePosition.X, MousePosition.Y)
     End Sub
-    Private Sub Checkbox1_MouseHover(sender As Object, e As System.EventArgs) Handles CheckBox1.MouseHover
+    Private Sub CheckBox1_MouseHover(sender As Object, e As System.EventArgs) Handles CheckBox1.MouseHover
         ToolTip1.Show("Wenn das Häkchen gesetzt ist, werden in dem Moment, in dem die Daten AUS DEM PROGRAMM AUF FILE AUF DER FESTPLATTE geschrieben werden, die Ertragsdaten gelöscht. " & vbNewLine & _
                         "Auf den Moment des Übertragens des Festplattenfiles in den Chip durch den Knopf 'Konfiguration schreiben' hat das Häkchen keinen Einfluss.", Me, MousePosition.X, MousePosition.Y)
     End Sub
