@@ -117,15 +117,15 @@ Public Class Form1
 
             hextemp = MidByteGet(Hexfile, 573, 4)
             ' Reassembles 573..576 low byte first. 160, 134, 1, 0 gives 100000.
-            TextBox17.Text = (Convert.ToInt64(hextemp(3)) * 256 * 256 * 256 + Convert.ToInt64(hextemp(2)) * 256 * 256 + Convert.ToInt64(hextemp(1)) * 256 + Convert.ToInt64(hextemp(0)).ToString)
+            TextBox17.Text = (Convert.ToInt64(hextemp(3)) * 256 * 256 * 256 + Convert.ToInt64(hextemp(2)) * 256 * 256 + Convert.ToInt64(hextemp(1)) * 256 + Convert.ToInt64(hextemp(0))).ToString
 
             hextemp = MidByteGet(Hexfile, 577, 2)
             TextBox18.Text = (Convert.ToInt16(hextemp(1)) * 256 + Convert.ToInt16(hextemp(0))).ToString
 
             hextemp = MidByteGet(Hexfile, 579, 1)
-            TextBox29.Text = CByte(hextemp(0)).ToString
+            TextBox29.Text = hextemp(0).ToString
             hextemp = MidByteGet(Hexfile, 580, 1)
-            TextBox28.Text = CByte(hextemp(0)).ToString
+            TextBox28.Text = hextemp(0).ToString
             hextemp = MidByteGet(Hexfile, 581, 2)
             TextBox30.Text = (Convert.ToInt16(hextemp(1)) * 256 + Convert.ToInt16(hextemp(0))).ToString
 
@@ -142,12 +142,12 @@ Public Class Form1
             dt1 = "27.8.2011"
             hextemp = MidByteGet(Hexfile, 625, 4)
             Dim diff1 As Integer
-            diff1 = Convert.ToInt64(hextemp(3)) * 256 * 256 * 256 + Convert.ToInt64(hextemp(2)) * 256 * 256 + Convert.ToInt64(hextemp(1)) * 256 + Convert.ToInt64(hextemp(0)).ToString
+            diff1 = Convert.ToInt64(hextemp(3)) * 256 * 256 * 256 + Convert.ToInt64(hextemp(2)) * 256 * 256 + Convert.ToInt64(hextemp(1)) * 256 + Convert.ToInt64(hextemp(0))
             ' The stored day number is 4256 on 27.8.2011, so subtracting gives the day offset from
             ' that date. Stored 4018 gives -238, which is 1.1.2011.
             diff1 = diff1 - 4256
 
-            TextBox33.Text = dt1.AddDays(diff1).Date.Date
+            TextBox33.Text = dt1.AddDays(diff1).Date
 
             hextemp = MidByteGet(Hexfile, 1061, 2)
             TextBox34.Text = (Convert.ToInt16(hextemp(1)) * 256 + Convert.ToInt16(hextemp(0))).ToString
@@ -156,7 +156,7 @@ Public Class Form1
             ' Reads 4051..4057, while the write side fills 4051..4056 and pads with zeros.
             TextBox35.Text = System.Text.Encoding.Default.GetString(MidByteGet(Hexfile, 4051, 6))
             hextemp = MidByteGet(Hexfile, 4058, 1)
-            TextBox36.Text = CByte(hextemp(0)).ToString
+            TextBox36.Text = hextemp(0).ToString
 
 
         Catch ex As Exception
@@ -492,7 +492,7 @@ Public Class Form1
         Catch ex As Exception
             MsgBox("Speicherdatum Minuten ist kein gültiges Datum!")
             dt = #1/1/2011#
-            TextBox33.Text = dt.Date.Date
+            TextBox33.Text = dt.Date
         End Try
 
 
