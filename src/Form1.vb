@@ -92,7 +92,7 @@ Public Class Form1
             TextBox11.Text = (Convert.ToInt16(hextemp(0)) * 256 + Convert.ToInt16(hextemp(1))).ToString
 
             hextemp = MidByteGet(Hexfile, 206, 31)
-            TextBox12.Text = System.Text.Encoding.Default.GetString(MidByteGet(Hexfile, 206, 31))
+            TextBox12.Text = System.Text.Encoding.Default.GetString(hextemp)
             ' Drops the first and the last character read, the "<" and ">" written by Button4_Click.
             TextBox12.Text = Mid$(TextBox12.Text, 2, Len(TextBox12.Text) - 2)
 
@@ -498,8 +498,7 @@ Public Class Form1
 
         ' Day number = days since 27.8.2011 + 4256, split low byte first into 625..628. 1.1.2011
         ' is 238 days earlier: 4256 - 238 = 4018 = 0x0FB2, stored as 178, 15, 0, 0.
-        i = DateDiff(DateInterval.Day, Vergleich, dt) + 4256
-        Wert = i
+        Wert = DateDiff(DateInterval.Day, Vergleich, dt) + 4256
         Restwert = CLng(Wert - (Int(Wert / 256)) * 256)
         Dividend = CLng(Int(Wert / 256))
 
